@@ -1,0 +1,9 @@
+Partial Class MyLabelHoliday2
+    Inherits Label
+
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class
